@@ -13,10 +13,11 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' DeviceDpi is the DPI of this form's screen, and 96 DPI is 100% scaling, so 144 DPI gives
-        ' 1.5 (150%). At exactly 96 the factor is 1 and no warning is shown. The designer sets
-        ' AutoScaleMode to None, so the fixed layout is not rescaled.
-        Dim zoomFactor As Single = (Me.DeviceDpi / 96.0F) ' Calcula el escalado del sistema operativo (96 DPI = 100% escala)
+        ' DpiX of the form's Graphics is the DPI of its screen (Mono's Control has no DeviceDpi),
+        ' and 96 DPI is 100% scaling, so 144 DPI gives 1.5 (150%). At exactly 96 the factor is 1
+        ' and no warning is shown. The designer sets AutoScaleMode to None, so the fixed layout is
+        ' not rescaled.
+        Dim zoomFactor As Single = (Me.CreateGraphics().DpiX / 96.0F) ' Calcula el escalado del sistema operativo (96 DPI = 100% escala)
         If zoomFactor > 1 Then
             MostrarAdvertenciaDPI(zoomFactor)
         End If
@@ -25,7 +26,7 @@ Public Class Form1
         ' front of the main window.
         Dim form_app As Form = New FormApp
         form_app.Show() 'Carga la aplicación en segundo plano
-        RichTextBox1.Rtf = rtfText
+        RichTextBox1.Rtf = TextoRTF(rtfText)
     End Sub
 
     ''' <summary>

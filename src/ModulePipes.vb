@@ -201,15 +201,15 @@ Public Module ModulePipes
 
     ''' <summary>
     ''' Searches a steel, ductile iron or concrete table on its second field and rounds down. It
-    ''' reports the last row whose second field is below diPLA, or the first row when diPLA is below
-    ''' all of them. Results go to s_dn (the row's first field as text), d_dint (its second field),
+    ''' reports the last row whose second field is below diPLA, or the first row when none is below
+    ''' diPLA. Results go to s_dn (the row's first field as text), d_dint (its second field),
     ''' s_serie and d_rugAbsAFH0..2. Rows must be in ascending order of their second field for the
     ''' reported row to be the nearest one below.
     ''' </summary>
     Public Sub Equivalente(diPLA As Double, ByVal Tabla As String)
 
-        ' dint and dnout hold the best row below diPLA found so far. They start at 0.0, and that
-        ' is what is reported if the scan ends before any row below diPLA has been seen.
+        ' dint and dnout hold the best row below diPLA found so far. They start at the first row,
+        ' and that is what is reported if the scan ends before any row below diPLA has been seen.
         Dim dExt, dn As Double, dint As Double = 0.0, dnout As Double = 0.0
         Dim conta1 As Integer, tamaño As Integer
 
@@ -229,6 +229,7 @@ Public Module ModulePipes
         ' tamaño - 1 is the index of the last row. There is no Try in this method, so a Matriz of
         ' Nothing raises NullReferenceException at Matriz.Length and it reaches the caller.
         conta1 = 0 : tamaño = Matriz.Length
+        dint = Matriz(0).Item2 : dnout = Matriz(0).Item1
         For Each libro In Matriz
             ' Reaching the last index ends the scan before that row is tested, so the last row is
             ' never reported. With diPLA = 2500 on "hormigon" the result is the 1800 row. The
@@ -254,7 +255,8 @@ Public Module ModulePipes
 
             ' Equality passes neither test, so a row equal to diPLA never becomes the answer: 600
             ' on "hormigon" reports 500. If diPLA equals the first row's second field, the next
-            ' row ends the scan while dint and dnout are still 0.0, and s_dn becomes "0".
+            ' row ends the scan while dint and dnout still hold the first row, which is reported:
+            ' 500 on "hormigon" gives 500.
             If diPLA > dExt Then
                 dint = dExt
                 dnout = dn
