@@ -115,11 +115,11 @@ Public Class FormApp
     End Sub
 
     ''' <summary>
-    ''' Form1, el formulario principal de la aplicación, solo está oculto: al cerrar esta ventana
-    ''' termina el programa.
+    ''' Form1, el formulario principal de la aplicación, solo está oculto: al cerrar esta ventana se
+    ''' cierra también, y termina el programa.
     ''' </summary>
     Private Sub FormApp_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        Application.Exit()
+        Form1.Close()
     End Sub
 
 End Class

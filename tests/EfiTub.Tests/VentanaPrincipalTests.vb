@@ -9,7 +9,8 @@ Public Class VentanaPrincipalTests
 
     <Fact>
     Public Sub Arranque_Form1AbreLaVentanaPrincipalYAceptarLaOculta()
-        Dim inicio As New Form1()
+        ' Form1's default instance, which My.MyApplication makes the main form.
+        Dim inicio As Form1 = EfiTub.My.MyProject.Forms.Form1
         inicio.Show()
         Dim app As FormApp = Application.OpenForms.OfType(Of FormApp)().Single()
         Assert.True(app.Visible)
