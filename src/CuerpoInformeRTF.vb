@@ -19,7 +19,7 @@ Module CuerpoInformeRTF
 \b0\fs20\par
 \fs18 Siendo: \par
        P = Potencia expresada en kW \par
-       d = Densidad del agua (1000 kg/m³)
+       d = Densidad del agua (1000 kg/m³) \par
        Q = Caudal en m³/s \par 
        g = Gravedad (9.81 m/s²) \par
        H = Presi\'f3n en mca \par

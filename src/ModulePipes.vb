@@ -231,14 +231,6 @@ Public Module ModulePipes
         conta1 = 0 : tamaño = Matriz.Length
         dint = Matriz(0).Item2 : dnout = Matriz(0).Item1
         For Each libro In Matriz
-            ' Reaching the last index ends the scan before that row is tested, so the last row is
-            ' never reported. With diPLA = 2500 on "hormigon" the result is the 1800 row. The
-            ' series and roughness globals then hold the values of the row just before the last.
-            If conta1 = (tamaño - 1) Then
-                d_dint = dint
-                s_dn = CStr(dnout)
-                Exit For
-            End If
             ' These globals are written before the tests, so on exit they hold the row that
             ' stopped the scan, not the row that is reported. With 650 on "hormigon" they come
             ' from the 700 row while s_dn and d_dint report 600. All rows of one table share the
@@ -278,6 +270,14 @@ Public Module ModulePipes
                     s_dn = CStr(dnout)
                     Exit For
                 End If
+            End If
+            ' Reaching the last index ends the scan after that row is tested, so the last row is
+            ' reported when diPLA is above it. With diPLA = 2500 on "hormigon" the result is the
+            ' 2000 row.
+            If conta1 = (tamaño - 1) Then
+                d_dint = dint
+                s_dn = CStr(dnout)
+                Exit For
             End If
             conta1 = conta1 + 1
         Next
@@ -592,7 +592,7 @@ Public Module ModulePipes
         Tuple.Create(630.0, 595.4, "PVC-O  Clase 500 PN20", 20.0, 0.003, 0.025, 0.06),
         Tuple.Create(710.0, 671.6, "PVC-O  Clase 500 PN20", 20.0, 0.003, 0.025, 0.06),
         Tuple.Create(800.0, 756.8, "PVC-O  Clase 500 PN20", 20.0, 0.003, 0.025, 0.06),
-        Tuple.Create(900.0, 946.0, "PVC-O  Clase 500 PN20", 20.0, 0.003, 0.025, 0.06),
+        Tuple.Create(900.0, 851.4, "PVC-O  Clase 500 PN20", 20.0, 0.003, 0.025, 0.06),
         Tuple.Create(1000.0, 946.0, "PVC-O  Clase 500 PN20", 20.0, 0.003, 0.025, 0.06),
         Tuple.Create(1100.0, 1040.4, "PVC-O  Clase 500 PN20", 20.0, 0.003, 0.025, 0.06),
         Tuple.Create(1200.0, 1135.2, "PVC-O  Clase 500 PN20", 20.0, 0.003, 0.025, 0.06)
@@ -616,7 +616,7 @@ Public Module ModulePipes
         Tuple.Create(630.0, 586.8, "PVC-O  Clase 500 PN25", 25.0, 0.003, 0.025, 0.06),
         Tuple.Create(710.0, 661.2, "PVC-O  Clase 500 PN25", 25.0, 0.003, 0.025, 0.06),
         Tuple.Create(800.0, 745.2, "PVC-O  Clase 500 PN25", 25.0, 0.003, 0.025, 0.06),
-        Tuple.Create(900.0, 931.4, "PVC-O  Clase 500 PN25 ", 25.0, 0.003, 0.025, 0.06),
+        Tuple.Create(900.0, 838.2, "PVC-O  Clase 500 PN25", 25.0, 0.003, 0.025, 0.06),
         Tuple.Create(1000.0, 931.4, "PVC-O  Clase 500 PN25", 25.0, 0.003, 0.025, 0.06),
         Tuple.Create(1100.0, 1024.2, "PVC-O  Clase 500 PN25", 25.0, 0.003, 0.025, 0.06),
         Tuple.Create(1200.0, 1117.2, "PVC-O  Clase 500 PN25", 25.0, 0.003, 0.025, 0.06)
@@ -678,7 +678,7 @@ Public Module ModulePipes
         Tuple.Create(900.0, 831.2, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
         Tuple.Create(1000.0, 923.6, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
         Tuple.Create(1200.0, 1108.2, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
-        Tuple.Create(1400.0, 1313.0, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
+        Tuple.Create(1400.0, 1293.0, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
         Tuple.Create(1600.0, 1477.6, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
         Tuple.Create(1800.0, 1662.4, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
         Tuple.Create(2000.0, 1847.2, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
@@ -1014,7 +1014,7 @@ Public Module ModulePipes
         Tuple.Create(1300.0, 1287.8, "PRFV SN 10000 PN20", 20.0, 0.01, 0.04, 0.1),
         Tuple.Create(1400.0, 1386.7, "PRFV SN 10000 PN20", 20.0, 0.01, 0.04, 0.1),
         Tuple.Create(1500.0, 1485.6, "PRFV SN 10000 PN20", 20.0, 0.01, 0.04, 0.1),
-        Tuple.Create(1600.0, 1574.4, "PRFV SN 10000 PN20", 20.0, 0.01, 0.04, 0.1),
+        Tuple.Create(1600.0, 1584.4, "PRFV SN 10000 PN20", 20.0, 0.01, 0.04, 0.1),
         Tuple.Create(1700.0, 1683.3, "PRFV SN 10000 PN20", 20.0, 0.01, 0.04, 0.1),
         Tuple.Create(1800.0, 1782.2, "PRFV SN 10000 PN20", 20.0, 0.01, 0.04, 0.1),
         Tuple.Create(1900.0, 1881.1, "PRFV SN 10000 PN20", 20.0, 0.01, 0.04, 0.1),
@@ -1171,22 +1171,21 @@ Public Module ModulePipes
         Tuple.Create(914.4, 890.4, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(914.4, 894.4, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(914.4, 898.4, "Acero", 25.0, 0.075, 0.85, 2.0),
-        Tuple.Create(965.2, 895.2, "Acero", 25.0, 0.075, 0.85, 2.0),
-        Tuple.Create(965.2, 899.2, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(914.4, 900.4, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(914.4, 902.4, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(914.4, 904.4, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(965.2, 941.2, "Acero", 25.0, 0.075, 0.85, 2.0),
+        Tuple.Create(965.2, 945.2, "Acero", 25.0, 0.075, 0.85, 2.0),
+        Tuple.Create(965.2, 949.2, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(965.2, 951.2, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(965.2, 953.2, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(965.2, 955.2, "Acero", 25.0, 0.075, 0.85, 2.0),
-        Tuple.Create(1016.0, 992.0, "Acero", 25.0, 0.075, 0.85, 2.0),
-        Tuple.Create(1016.0, 996.0, "Acero", 25.0, 0.075, 0.85, 2.0),
-        Tuple.Create(1016.0, 997.0, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1016.0, 984.2, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1016.0, 990.6, "Acero", 25.0, 0.075, 0.85, 2.0),
+        Tuple.Create(1016.0, 992.0, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1016.0, 993.8, "Acero", 25.0, 0.075, 0.85, 2.0),
-        Tuple.Create(1118.0, 1103.8, "Acero", 25.0, 0.075, 0.85, 2.0),
+        Tuple.Create(1016.0, 996.0, "Acero", 25.0, 0.075, 0.85, 2.0),
+        Tuple.Create(1016.0, 997.0, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1067.0, 1032.0, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1067.0, 1038.4, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1067.0, 1043.2, "Acero", 25.0, 0.075, 0.85, 2.0),
@@ -1198,6 +1197,7 @@ Public Module ModulePipes
         Tuple.Create(1118.0, 1094.2, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1118.0, 1097.4, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1118.0, 1100.6, "Acero", 25.0, 0.075, 0.85, 2.0),
+        Tuple.Create(1118.0, 1103.8, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1168.0, 1133.0, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1168.0, 1139.4, "Acero", 25.0, 0.075, 0.85, 2.0),
         Tuple.Create(1168.0, 1144.2, "Acero", 25.0, 0.075, 0.85, 2.0),
@@ -1292,7 +1292,7 @@ Public Module ModulePipes
         Tuple.Create(900.0, 919.8, "Fundición dúctil", 31.0, 0.12, 1.075, 2.5),
         Tuple.Create(1000.0, 1021.0, "Fundición dúctil", 30.0, 0.12, 1.075, 2.5),
         Tuple.Create(1000.0, 1021.0, "Fundición dúctil", 30.0, 0.12, 1.075, 2.5),
-        Tuple.Create(1100.0, 1023.2, "Fundición dúctil", 30.0, 0.12, 1.075, 2.5),
+        Tuple.Create(1100.0, 1123.2, "Fundición dúctil", 30.0, 0.12, 1.075, 2.5),
         Tuple.Create(1200.0, 1224.4, "Fundición dúctil", 30.0, 0.12, 1.075, 2.5),
         Tuple.Create(1400.0, 1427.8, "Fundición dúctil", 30.0, 0.12, 1.075, 2.5),
         Tuple.Create(1500.0, 1529.0, "Fundición dúctil", 30.0, 0.12, 1.075, 2.5),

@@ -13,6 +13,9 @@ Public Class RtfToPdfConverter
         ' cleanup skips what was never created.
         Dim wordApp As Word.Application = Nothing
         Dim doc As Word.Document = Nothing
+        ' True once the Try block has closed the document and quit Word, so the Finally block
+        ' only releases them: a second Close or Quit would throw and skip the release.
+        Dim cerrados As Boolean = False
 
         Try
             ' Crear una nueva instancia de la aplicación Word
@@ -30,6 +33,7 @@ Public Class RtfToPdfConverter
             ' Cerrar el documento y la aplicación
             doc.Close(False)
             wordApp.Quit()
+            cerrados = True
 
             ' Notificar al usuario sobre el éxito
             MessageBox.Show("El PDF se guardó correctamente en: " & pdfFilePath, "Éxito", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -51,7 +55,7 @@ Public Class RtfToPdfConverter
                 ' Each object has its own Try, so a failure closing the document does not stop
                 ' Word from being released.
                 Try
-                    doc.Close(False)
+                    If Not cerrados Then doc.Close(False)
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(doc)
                 Catch
                     ' Error al cerrar el documento, continuamos para liberar el recurso
@@ -61,7 +65,7 @@ Public Class RtfToPdfConverter
 
             If Not wordApp Is Nothing Then
                 Try
-                    wordApp.Quit()
+                    If Not cerrados Then wordApp.Quit()
                     System.Runtime.InteropServices.Marshal.ReleaseComObject(wordApp)
                 Catch
                     ' Error al cerrar Word, continuamos para liberar el recurso

@@ -96,10 +96,14 @@ Public Class InformeTests
         Assert.Equal({"140", "143.1"}, {b.DN, b.Dint.ToString(Globalization.CultureInfo.InvariantCulture)})
         Assert.Equal({0.12, 1.075, 2.5}, b.Rugosidad)
         Assert.Equal(Tuple.Create(120.0, 50.0, "Fundición dúctil"), Tuple.Create(b.Longitud, b.Caudal, b.Serie))
+        ' b) the inner diameter 1061.4 (PVC-O DN 1100) rounds up to the DN 1100 row, 1123.2.
+        plasticos(0).Dint = 1061.4
+        Dim b1100 = TramosEquivalentes(plasticos, "fundicion", True).Single()
+        Assert.Equal({"1100", "1123.2"}, {b1100.DN, b1100.Dint.ToString(Globalization.CultureInfo.InvariantCulture)})
     End Sub
 
     <Fact>
-    Public Sub Equivalente_UnDiametroIgualAlDeLaPrimeraFilaDaEsaFila()
+    Public Sub Equivalente_DaLaFilaMasCercanaPorDebajoOLaPrimera()
         Equivalente(500, "hormigon")
         Assert.Equal("500", s_dn)
         Assert.Equal(500.0, d_dint)
@@ -108,6 +112,12 @@ Public Class InformeTests
         Assert.Equal("600", s_dn)
         Equivalente(450, "hormigon")
         Assert.Equal("500", s_dn)
+        ' Above every row, the last row is reported.
+        Equivalente(2500, "hormigon")
+        Assert.Equal("2000", s_dn)
+        ' Steel rows in ascending order: 1100 gives 1097.4 (DN 1118), not 993.8 (DN 1016).
+        Equivalente(1100, "acero")
+        Assert.Equal({"1118", "1097.4"}, {s_dn, d_dint.ToString(Globalization.CultureInfo.InvariantCulture)})
     End Sub
 
     <Fact>

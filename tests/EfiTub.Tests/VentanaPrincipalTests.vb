@@ -36,6 +36,13 @@ Public Class VentanaPrincipalTests
             Assert.Equal("Serie: PE100 SDR 17 PN10", app.lblSerie.Text)
             Assert.Equal("PN: 10", app.lblPN.Text)
             Assert.Equal("Rugosidad (mm): " & 0.003 & " / " & 0.015 & " / " & 0.04, app.lblRugosidad.Text)
+
+            ' PVC-O DN 900 has an inner diameter below 900, and its series text no trailing space.
+            EligeTubo(app, "PVC-O -- PN20 (Clase 500 C=1,4)", 900)
+            Assert.Equal("Diámetro interior (mm): " & 851.4, app.lblDint.Text)
+            EligeTubo(app, "PVC-O -- PN25 (Clase 500 C=1,4)", 900)
+            Assert.Equal("Diámetro interior (mm): " & 838.2, app.lblDint.Text)
+            Assert.Equal("Serie: PVC-O  Clase 500 PN25", app.lblSerie.Text)
         End Using
     End Sub
 
