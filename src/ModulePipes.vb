@@ -40,11 +40,8 @@ Public Module ModulePipes
             Case "PVC-U -- SDR 21 -- PN12.5"
                 Matriz = MatrizPVCU_12
 
-            ' The array names do not follow the PN in this pair. PN10 uses MatrizPVCU_125, whose
-            ' rows are SDR 26 PN10, and the PN12.5 case above uses MatrizPVCU_12. Check the series
-            ' text in the rows, not the name, before swapping them.
             Case "PVC-U -- SDR 26 -- PN10"
-                Matriz = MatrizPVCU_125
+                Matriz = MatrizPVCU_10
 
             Case "PVC-U -- SDR 17 -- PN16"
                 Matriz = MatrizPVCU_16
@@ -70,27 +67,27 @@ Public Module ModulePipes
             Case "PVC-O -- PN25 (Clase 500 C=1,4)"
                 Matriz = MatrizPVCO_25
 
-            ' The PE100 array names carry the PN, with 12 standing for PN12.5.
+            ' The array names carry the PN, with 12 standing for PN12.5.
             Case "PE100 -- SDR 26 -- PN6"
-                Matriz = MatrizE100_6
+                Matriz = MatrizPE100_6
 
             Case "PE100 -- SDR 21 -- PN8"
-                Matriz = MatrizE100_8
+                Matriz = MatrizPE100_8
 
             Case "PE100 -- SDR 17 -- PN10"
-                Matriz = MatrizE100_10
+                Matriz = MatrizPE100_10
 
             Case "PE100 -- SDR 13.6 -- PN12.5"
-                Matriz = MatrizE100_12
+                Matriz = MatrizPE100_12
 
             Case "PE100 -- SDR 11 -- PN16"
-                Matriz = MatrizE100_16
+                Matriz = MatrizPE100_16
 
             Case "PE100 -- SDR 9 -- PN20"
-                Matriz = MatrizE100_20
+                Matriz = MatrizPE100_20
 
             Case "PE100 -- SDR 7.4 -- PN25"
-                Matriz = MatrizE100_25
+                Matriz = MatrizPE100_25
 
             ' The SN 5000 arrays carry "_5_" in their names; the SN 10000 ones below do not.
             Case "PRFV SN 5000 PN 6"
@@ -413,7 +410,7 @@ Public Module ModulePipes
     ''' Holds SDR 26 PN10 and is selected by the PN10 label. Sizes run from 110 to 800 only, so a
     ''' larger size is not found by Dint.
     ''' </summary>
-    Public MatrizPVCU_125() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
+    Public MatrizPVCU_10() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
         Tuple.Create(110.0, 101.6, "PVC-U SDR 26 PN10", 10.0, 0.003, 0.025, 0.06),
         Tuple.Create(125.0, 115.4, "PVC-U SDR 26 PN10", 10.0, 0.003, 0.025, 0.06),
         Tuple.Create(140.0, 129.2, "PVC-U SDR 26 PN10", 10.0, 0.003, 0.025, 0.06),
@@ -627,7 +624,7 @@ Public Module ModulePipes
     ''' PE100 SDR 13.6. Every PE table uses the roughness triple 0.003, 0.015, 0.04. The 800 row
     ''' appears twice with equal values, so vectorDN lists 800 twice.
     ''' </summary>
-    Public MatrizE100_12() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
+    Public MatrizPE100_12() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
         Tuple.Create(110.0, 93.8, "PE100 SDR 13.6 PN12.5", 12.5, 0.003, 0.015, 0.04),
         Tuple.Create(125.0, 106.6, "PE100 SDR 13.6 PN12.5", 12.5, 0.003, 0.015, 0.04),
         Tuple.Create(140.0, 119.4, "PE100 SDR 13.6 PN12.5", 12.5, 0.003, 0.015, 0.04),
@@ -656,7 +653,7 @@ Public Module ModulePipes
     ''' <summary>
     ''' PE100 SDR 26, the widest range here, up to 2250; ArrayDN yields 26 sizes from it.
     ''' </summary>
-    Public MatrizE100_6() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
+    Public MatrizPE100_6() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
         Tuple.Create(110.0, 101.6, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
         Tuple.Create(125.0, 115.4, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
         Tuple.Create(140.0, 129.2, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
@@ -684,7 +681,7 @@ Public Module ModulePipes
         Tuple.Create(2000.0, 1847.2, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04),
         Tuple.Create(2250.0, 2078.0, "PE100 SDR 26 PN6", 6.0, 0.003, 0.015, 0.04)
     }
-    Public MatrizE100_8() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
+    Public MatrizPE100_8() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
         Tuple.Create(110.0, 99.4, "PE100 SDR 21 PN8", 8.0, 0.003, 0.015, 0.04),
         Tuple.Create(125.0, 113.0, "PE100 SDR 21 PN8", 8.0, 0.003, 0.015, 0.04),
         Tuple.Create(140.0, 126.6, "PE100 SDR 21 PN8", 8.0, 0.003, 0.015, 0.04),
@@ -712,7 +709,7 @@ Public Module ModulePipes
         Tuple.Create(2000.0, 1809.4, "PE100 SDR 21 PN8", 8.0, 0.003, 0.015, 0.04),
         Tuple.Create(2250.0, 2035.6, "PE100 SDR 21 PN8", 8.0, 0.003, 0.015, 0.04)
     }
-    Public MatrizE100_10() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
+    Public MatrizPE100_10() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
         Tuple.Create(110.0, 96.8, "PE100 SDR 17 PN10", 10.0, 0.003, 0.015, 0.04),
         Tuple.Create(125.0, 110.2, "PE100 SDR 17 PN10", 10.0, 0.003, 0.015, 0.04),
         Tuple.Create(140.0, 123.4, "PE100 SDR 17 PN10", 10.0, 0.003, 0.015, 0.04),
@@ -742,7 +739,7 @@ Public Module ModulePipes
     ''' <summary>
     ''' PE100 SDR 11, up to 630, with the same inner diameters as PVC-U SDR 11 up to 200.
     ''' </summary>
-    Public MatrizE100_16() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
+    Public MatrizPE100_16() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
         Tuple.Create(110.0, 90.0, "PE100 SDR 11 PN16", 16.0, 0.003, 0.015, 0.04),
         Tuple.Create(125.0, 102.2, "PE100 SDR 11 PN16", 16.0, 0.003, 0.015, 0.04),
         Tuple.Create(140.0, 114.6, "PE100 SDR 11 PN16", 16.0, 0.003, 0.015, 0.04),
@@ -760,7 +757,7 @@ Public Module ModulePipes
         Tuple.Create(560.0, 458.2, "PE100 SDR 11 PN16", 16.0, 0.003, 0.015, 0.04),
         Tuple.Create(630.0, 515.6, "PE100 SDR 11 PN16", 16.0, 0.003, 0.015, 0.04)
     }
-    Public MatrizE100_20() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
+    Public MatrizPE100_20() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
         Tuple.Create(110.0, 85.4, "PE100 SDR 9 PN20", 20.0, 0.003, 0.015, 0.04),
         Tuple.Create(125.0, 97.0, "PE100 SDR 9 PN20", 20.0, 0.003, 0.015, 0.04),
         Tuple.Create(140.0, 108.6, "PE100 SDR 9 PN20", 20.0, 0.003, 0.015, 0.04),
@@ -776,7 +773,7 @@ Public Module ModulePipes
         Tuple.Create(450.0, 350.0, "PE100 SDR 9 PN20", 20.0, 0.003, 0.015, 0.04),
         Tuple.Create(500.0, 388.4, "PE100 SDR 9 PN20", 20.0, 0.003, 0.015, 0.04)
     }
-    Public MatrizE100_25() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
+    Public MatrizPE100_25() As Tuple(Of Double, Double, String, Double, Double, Double, Double) = {
         Tuple.Create(110.0, 79.8, "PE100 SDR 7.4 PN25", 25.0, 0.003, 0.015, 0.04),
         Tuple.Create(125.0, 90.8, "PE100 SDR 7.4 PN25", 25.0, 0.003, 0.015, 0.04),
         Tuple.Create(140.0, 101.6, "PE100 SDR 7.4 PN25", 25.0, 0.003, 0.015, 0.04),

@@ -73,7 +73,7 @@ Public Class VentanaPrincipalTests
             app.txtLongitud.Text = "120"
             app.AgregarTramo.PerformClick()
 
-            ' The PN10 label of PVC-U points at the array named MatrizPVCU_125.
+            ' A PVC-U segment given by its velocity.
             EligeTubo(app, "PVC-U -- SDR 26 -- PN10", 110)
             app.txtVelocidad.Text = "1.2"
             app.txtLongitud.Text = "80"
