@@ -24,13 +24,12 @@ Public Module ModulePipes
     ''' catalogue too.
     ''' </summary>
     Public Sub AsignaPlasticoaMatriz()
-        Dim x As String = TipoDePlastico
 
         ' Labels must match character for character, including spaces, the "--" separators and the
         ' decimal mark, which is "." in the PVC-U labels and "," in the PVC-O ones ("PN12.5"
         ' against "PN12,5"). A label not listed here leaves Matriz unchanged, so the previous
         ' table stays in use, including a steel, iron or concrete table set by Equivalente.
-        Select Case x
+        Select Case TipoDePlastico
 
             Case "PVC-U -- SDR 41 -- PN6"
                 Matriz = MatrizPVCU_6
@@ -137,11 +136,11 @@ Public Module ModulePipes
             ' The Nothing test comes first and AndAlso stops there, so Count is never called
             ' before any table has been chosen.
             If Matriz IsNot Nothing AndAlso Matriz.Count > 0 Then
-                For Each libro In Matriz
+                For Each fila In Matriz
                     ' CInt rounds to nearest with halves to even, so 219.1 gives 219 and 323.9
                     ' gives 324. The plastic and fibreglass tables hold whole sizes only, so they
                     ' pass through unchanged.
-                    vectorDN.Add(CInt(libro.Item1))
+                    vectorDN.Add(CInt(fila.Item1))
                 Next
             End If
         Catch ex As Exception
@@ -165,24 +164,24 @@ Public Module ModulePipes
                 ' A size missing from the table matches no row, and every global keeps its
                 ' previous value. For example, 180 is absent from the PVC-O PN6 table. Sizes taken
                 ' from vectorDN built on the same table always match.
-                For Each libro In Matriz
+                For Each fila In Matriz
                     ' s_dn is parsed again on every row. A text that is not a whole number, such
                     ' as an empty string or a fractional size left by Equivalente, throws
                     ' FormatException. The Catch below handles it and no global changes. Parsing
                     ' follows the current culture.
-                    If libro.Item1 = Integer.Parse(s_dn) Then
-                        d_dint = libro.Item2
-                        s_serie = libro.Item3
+                    If fila.Item1 = Integer.Parse(s_dn) Then
+                        d_dint = fila.Item2
+                        s_serie = fila.Item3
                         ' CStr uses the current culture, so under a comma-decimal culture 12.5
                         ' becomes "12,5" and 0.003 becomes "0,003". The d_rugAbsP values below
                         ' keep the same figures as numbers.
-                        s_Pn = CStr(libro.Item4)
-                        s_rug1 = CStr(libro.Item5)
-                        s_rug2 = CStr(libro.Item6)
-                        s_rug3 = CStr(libro.Item7)
-                        d_rugAbsP0 = libro.Item5
-                        d_rugAbsP1 = libro.Item6
-                        d_rugAbsP2 = libro.Item7
+                        s_Pn = CStr(fila.Item4)
+                        s_rug1 = CStr(fila.Item5)
+                        s_rug2 = CStr(fila.Item6)
+                        s_rug3 = CStr(fila.Item7)
+                        d_rugAbsP0 = fila.Item5
+                        d_rugAbsP1 = fila.Item6
+                        d_rugAbsP2 = fila.Item7
                         ' The first matching row wins. The duplicated rows in these tables (800 in
                         ' PE100 SDR 13.6, 1000 in ductile iron) carry equal values, so which copy
                         ' is hit makes no difference.
@@ -207,8 +206,8 @@ Public Module ModulePipes
 
         ' dint and dnout hold the best row below diPLA found so far. They start at the first row,
         ' and that is what is reported if the scan ends before any row below diPLA has been seen.
-        Dim dExt, dn As Double, dint As Double = 0.0, dnout As Double = 0.0
-        Dim conta1 As Integer, tamaño As Integer
+        Dim dintFila, dn, dint, dnout As Double
+        Dim indice As Integer, tamaño As Integer
 
         ' Tabla must be exactly "acero", "fundicion" or "hormigon". Any other value leaves Matriz
         ' as it was, possibly a plastic table, and the search runs over that table. In every case
@@ -225,20 +224,20 @@ Public Module ModulePipes
 
         ' tamaño - 1 is the index of the last row. There is no Try in this method, so a Matriz of
         ' Nothing raises NullReferenceException at Matriz.Length and it reaches the caller.
-        conta1 = 0 : tamaño = Matriz.Length
+        indice = 0 : tamaño = Matriz.Length
         dint = Matriz(0).Item2 : dnout = Matriz(0).Item1
-        For Each libro In Matriz
+        For Each fila In Matriz
             ' These globals are written before the tests, so on exit they hold the row that
             ' stopped the scan, not the row that is reported. With 650 on "hormigon" they come
             ' from the 700 row while s_dn and d_dint report 600. All rows of one table share the
             ' roughness triple, so only s_serie can differ in practice.
-            d_rugAbsAFH0 = libro.Item5
-            d_rugAbsAFH1 = libro.Item6
-            d_rugAbsAFH2 = libro.Item7
-            s_serie = libro.Item3
-            dExt = libro.Item2
-            dn = libro.Item1
-            If libro.Item1 = 0 Then
+            d_rugAbsAFH0 = fila.Item5
+            d_rugAbsAFH1 = fila.Item6
+            d_rugAbsAFH2 = fila.Item7
+            s_serie = fila.Item3
+            dintFila = fila.Item2
+            dn = fila.Item1
+            If fila.Item1 = 0 Then
                 Exit For
             End If
 
@@ -246,17 +245,17 @@ Public Module ModulePipes
             ' on "hormigon" reports 500. If diPLA equals the first row's second field, the next
             ' row ends the scan while dint and dnout still hold the first row, which is reported:
             ' 500 on "hormigon" gives 500.
-            If diPLA > dExt Then
-                dint = dExt
+            If diPLA > dintFila Then
+                dint = dintFila
                 dnout = dn
             End If
 
             ' The first row above diPLA ends the scan. On row 0 there is nothing smaller, so that
             ' row itself is reported: 450 on "hormigon" gives 500. Otherwise the best smaller row
             ' wins: 650 gives 600, and on "fundicion" 300 gives s_dn "250" and d_dint 260.4.
-            If diPLA < dExt Then
-                If conta1 = 0 Then
-                    d_dint = dExt
+            If diPLA < dintFila Then
+                If indice = 0 Then
+                    d_dint = dintFila
                     ' CStr follows the current culture, so a fractional first field from the steel
                     ' table, such as 219.1, becomes "219,1" under a comma-decimal culture. Either
                     ' form cannot be read back by Dint's Integer.Parse.
@@ -271,12 +270,12 @@ Public Module ModulePipes
             ' Reaching the last index ends the scan after that row is tested, so the last row is
             ' reported when diPLA is above it. With diPLA = 2500 on "hormigon" the result is the
             ' 2000 row.
-            If conta1 = (tamaño - 1) Then
+            If indice = (tamaño - 1) Then
                 d_dint = dint
                 s_dn = CStr(dnout)
                 Exit For
             End If
-            conta1 = conta1 + 1
+            indice = indice + 1
         Next
     End Sub
 
@@ -287,8 +286,8 @@ Public Module ModulePipes
     ''' </summary>
     Public Sub EquivalenteAjustado(diPLA As Double, ByVal Tabla As String)
 
-        Dim dExt, dn, dint, cYsoft, inter As Double
-        Dim conta1 As Integer
+        Dim dintFila, dn, dint, dintMayor, inter As Double
+        Dim indice As Integer
 
 
         ' Same rule as in Equivalente: an unknown Tabla searches whatever Matriz already holds,
@@ -302,51 +301,51 @@ Public Module ModulePipes
                 Matriz = MatrizHormigon
         End Select
 
-        conta1 = 0
+        indice = 0
         ' The reported row is always the first one whose second field is greater than diPLA, so
         ' this version rounds up. Rows below diPLA only write values that this row then
         ' overwrites. Example with "hormigon" and diPLA = 650: the 500 and 600 rows are written in
         ' turn, then the 700 row is reported as s_dn "700" and d_dint 700. Compare Equivalente,
         ' which reports 600 for the same input.
-        For Each libro In Matriz
+        For Each fila In Matriz
 
             ' These globals are written from every visited row before the tests. The scan stops on
             ' the reported row, so the series and the three roughness values on exit belong to
             ' that row.
-            d_rugAbsAFH0 = libro.Item5
-            d_rugAbsAFH1 = libro.Item6
-            d_rugAbsAFH2 = libro.Item7
-            s_serie = libro.Item3
-            dExt = libro.Item2
-            dn = libro.Item1
+            d_rugAbsAFH0 = fila.Item5
+            d_rugAbsAFH1 = fila.Item6
+            d_rugAbsAFH2 = fila.Item7
+            s_serie = fila.Item3
+            dintFila = fila.Item2
+            dn = fila.Item1
 
             ' Each row below diPLA overwrites s_dn and d_dint as the scan goes. If diPLA exceeds
             ' every row, the last row is left in place, e.g. 2500 on "hormigon" gives s_dn "2000"
             ' and d_dint 2000.
-            If diPLA > dExt Then
-                dint = dExt
+            If diPLA > dintFila Then
+                dint = dintFila
                 s_dn = CStr(dn)
                 d_dint = dint
             End If
 
             ' Equality passes neither test, so a row whose second field equals diPLA is passed
             ' over and the next larger row is reported: 600 on "hormigon" gives 700, not 600.
-            If diPLA < dExt Then
-                If conta1 = 0 Then
-                    d_dint = dExt
+            If diPLA < dintFila Then
+                If indice = 0 Then
+                    d_dint = dintFila
                     s_dn = CStr(dn)
                     Exit For
                 Else
-                    conta1 = conta1 + 1
-                    cYsoft = dExt
-                    inter = Math.Abs(dExt - dint)
-                    If Math.Abs(dExt - cYsoft) < inter Then
-                        s_dn = CStr(dExt)
-                        d_dint = cYsoft
+                    indice = indice + 1
+                    dintMayor = dintFila
+                    inter = Math.Abs(dintFila - dint)
+                    If Math.Abs(dintFila - dintMayor) < inter Then
+                        s_dn = CStr(dintFila)
+                        d_dint = dintMayor
                     End If
-                    If dExt = inter Then
-                        s_dn = CStr(dExt)
-                        d_dint = cYsoft
+                    If dintFila = inter Then
+                        s_dn = CStr(dintFila)
+                        d_dint = dintMayor
                         Exit For
                     End If
                     Exit For
