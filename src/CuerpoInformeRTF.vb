@@ -5,7 +5,7 @@ Module CuerpoInformeRTF
     ''' three values are read and joined in each time it is read, so every report shows the values
     ''' in force. For example, d_rendimiento = 0.75 prints as 75 %.
     ''' </summary>
-    Public ReadOnly Property informeBoma As String
+    Public ReadOnly Property informeBomba As String
         Get
             Return "\page 
 \b\fs24 6. Datos de consumo y funcionamiento de la bomba de agua\par
@@ -35,10 +35,10 @@ Module CuerpoInformeRTF
 \par
 \par
 
- " 'Cierre de informeBoma
+ " 'Cierre de informeBomba
         End Get
     End Property
-    'Estes es el informe por defecto generado de la Bomba
+    'Este es el informe por defecto generado de la Bomba
 
     ' Sistemas comparados: el plástico tal como se introdujo y los equivalentes de las tablas de
     ' acero, fundición y hormigón de ModulePipes, en el mismo orden.
@@ -48,7 +48,7 @@ Module CuerpoInformeRTF
     ''' <summary>
     ''' The whole RTF report: title and purpose, the plastic segments (1) and their steel, ductile
     ''' iron and concrete equivalents (2 to 4) with their head losses, each system's circuit head
-    ''' loss (5), informeBoma (6), and the yearly power, energy and cost of each system (7).
+    ''' loss (5), informeBomba (6), and the yearly power, energy and cost of each system (7).
     ''' </summary>
     Public Function GeneraInforme(plasticos As List(Of Tramo), porDiametroInterior As Boolean) As String
         Dim circuitos As New List(Of List(Of Tramo)) From {plasticos}
@@ -91,7 +91,7 @@ Module CuerpoInformeRTF
         Next
         rtf.AppendLine("\pard")
 
-        rtf.AppendLine(informeBoma)
+        rtf.AppendLine(informeBomba)
 
         rtf.AppendLine("\plain\f0\par{\b\fs24 7. Comparativa de costes\par}")
         rtf.AppendLine("\fs20 Potencia de la bomba P con el mayor caudal de los tramos (el de la bomba), energ\'eda anual P \'d7 horas y coste anual con el precio del kWh; el sobrecoste es el de cada sistema sobre el pl\'e1stico con la misma rugosidad.\par")
