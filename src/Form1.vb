@@ -17,7 +17,7 @@ Public Class Form1
         ' and 96 DPI is 100% scaling, so 144 DPI gives 1.5 (150%). At exactly 96 the factor is 1
         ' and no warning is shown. The designer sets AutoScaleMode to None, so the fixed layout is
         ' not rescaled.
-        Dim zoomFactor As Single = (Me.CreateGraphics().DpiX / 96.0F) ' Calcula el escalado del sistema operativo (96 DPI = 100% escala)
+        Dim zoomFactor As Single = Me.CreateGraphics().DpiX / 96.0F ' Calcula el escalado del sistema operativo (96 DPI = 100% escala)
         If zoomFactor > 1 Then
             MostrarAdvertenciaDPI(zoomFactor)
         End If

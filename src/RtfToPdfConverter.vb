@@ -56,7 +56,7 @@ Public Class RtfToPdfConverter
                 ' Word from being released.
                 Try
                     If Not cerrados Then doc.Close(False)
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(doc)
+                    Marshal.ReleaseComObject(doc)
                 Catch
                     ' Error al cerrar el documento, continuamos para liberar el recurso
                 End Try
@@ -66,7 +66,7 @@ Public Class RtfToPdfConverter
             If Not wordApp Is Nothing Then
                 Try
                     If Not cerrados Then wordApp.Quit()
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(wordApp)
+                    Marshal.ReleaseComObject(wordApp)
                 Catch
                     ' Error al cerrar Word, continuamos para liberar el recurso
                 End Try
